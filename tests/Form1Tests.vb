@@ -6,6 +6,7 @@ Public Class Form1Tests
     Implements IDisposable
 
     Private ReadOnly f As New complement.Form1()
+    Private ReadOnly ZeroAtEightBits As String() = {" 0000 0000", "00", "0", " 1111 1111", "FF", "-1", " 0000 0000", "00", "0"}
 
     Public Sub New()
         f.Show()
@@ -41,7 +42,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub StartShowsZeroAtEightBits()
         Assert.True(f.RadioButton2.Checked)
-        Assert.Equal({" 0000 0000", "00", "0", " 1111 1111", "FF", "-1", " 0000 0000", "00", "0"}, Rows())
+        Assert.Equal(ZeroAtEightBits, Rows())
     End Sub
 
     <Fact>
@@ -67,7 +68,7 @@ Public Class Form1Tests
     Public Sub DecimalOutOfRangeOverflowsAndEmptyIsZero()
         Assert.Equal({"オーバーフロー", "", "128", "", "", "", "", "", ""}, FromDecimal("128"))
         Assert.Equal("オーバーフロー", FromDecimal("-129")(0))
-        Assert.Equal({" 0000 0000", "00", "0", " 1111 1111", "FF", "-1", " 0000 0000", "00", "0"}, FromDecimal(""))
+        Assert.Equal(ZeroAtEightBits, FromDecimal(""))
     End Sub
 
     <Fact>
@@ -75,7 +76,7 @@ Public Class Form1Tests
         Assert.Equal({" 0000 1010", "0A", "10", " 1111 0101", "F5", "-11", " 1111 0110", "F6", "-10"}, FromHex("A"))
         Assert.Equal({" 1111 1111", "FF", "-1", " 0000 0000", "00", "0", " 0000 0001", "01", "1"}, FromHex("FF"))
         Assert.Equal({" 1000 0000", "80", "-128", " 0111 1111", "7F", "127", " 1000 0000", "80", "-128"}, FromHex("80"))
-        Assert.Equal({" 0000 0000", "00", "0", " 1111 1111", "FF", "-1", " 0000 0000", "00", "0"}, FromHex(""))
+        Assert.Equal(ZeroAtEightBits, FromHex(""))
     End Sub
 
     <Fact>
