@@ -43,7 +43,9 @@ Public Class Form1
     Private Sub calc()
         Dim n As Integer
         If Dec0.Text = "" Then Dec0.Text = "0"
-        n = Val(Dec0.Text)
+        ' Val's result is held to one past either end first, so a number too big for Integer also
+        ' shows overflow.
+        n = Math.Max(nMin - 1, Math.Min(nMax + 1, Val(Dec0.Text)))
         ' Range is checked first because toBinary and toHex keep only the low nbit bits and would
         ' show a wrong pattern.
         If n < nMin Or nMax < n Then

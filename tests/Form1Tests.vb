@@ -64,6 +64,8 @@ Public Class Form1Tests
     Public Sub DecimalOutOfRangeOverflowsAndEmptyIsZero()
         Assert.Equal({"オーバーフロー", "", "128", "", "", "", "", "", ""}, FromDecimal("128"))
         Assert.Equal("オーバーフロー", FromDecimal("-129")(0))
+        Assert.Equal("オーバーフロー", FromDecimal("12345678901")(0))
+        Assert.Equal("オーバーフロー", FromDecimal("-12345678901")(0))
         Assert.Equal(ZeroAtEightBits, FromDecimal(""))
     End Sub
 
