@@ -3,6 +3,7 @@ Public Class Form1Tests
 
     Private ReadOnly f As New complement.Form1()
     Private ReadOnly ZeroAtEightBits As String() = {" 0000 0000", "00", "0", " 1111 1111", "FF", "-1", " 0000 0000", "00", "0"}
+    Private ReadOnly SmallestAtEightBits As String() = {" 1000 0000", "80", "-128", " 0111 1111", "7F", "127", " 1000 0000", "80", "-128"}
 
     Public Sub New()
         f.Show()
@@ -57,7 +58,7 @@ Public Class Form1Tests
     Public Sub DecimalConvertsPositiveNegativeAndSmallest()
         Assert.Equal({" 0000 0101", "05", "5", " 1111 1010", "FA", "-6", " 1111 1011", "FB", "-5"}, FromDecimal("5"))
         Assert.Equal({" 1111 1011", "FB", "-5", " 0000 0100", "04", "4", " 0000 0101", "05", "5"}, FromDecimal("-5"))
-        Assert.Equal({" 1000 0000", "80", "-128", " 0111 1111", "7F", "127", " 1000 0000", "80", "-128"}, FromDecimal("-128"))
+        Assert.Equal(SmallestAtEightBits, FromDecimal("-128"))
     End Sub
 
     <Fact>
@@ -73,7 +74,7 @@ Public Class Form1Tests
     Public Sub HexPadsAndReadsSignBitAsNegative()
         Assert.Equal({" 0000 1010", "0A", "10", " 1111 0101", "F5", "-11", " 1111 0110", "F6", "-10"}, FromHex("A"))
         Assert.Equal({" 1111 1111", "FF", "-1", " 0000 0000", "00", "0", " 0000 0001", "01", "1"}, FromHex("FF"))
-        Assert.Equal({" 1000 0000", "80", "-128", " 0111 1111", "7F", "127", " 1000 0000", "80", "-128"}, FromHex("80"))
+        Assert.Equal(SmallestAtEightBits, FromHex("80"))
         Assert.Equal(ZeroAtEightBits, FromHex(""))
     End Sub
 
