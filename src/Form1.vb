@@ -63,8 +63,8 @@ Public Class Form1
         If 0 <= n Then
             Comp0.Text = toBinary(n)
             ' Inverting all nbit bits equals 2^nbit - 1 - n, e.g. 8 bits, n = 5: 250 = 1111 1010.
-            ' For n = 0 the next line passes 2^nbit, whose extra top bit toBinary and toHex drop,
-            ' giving all zeros.
+            ' For n = 0 the Comp2 and Hex2 lines pass 2^nbit, whose extra top bit toBinary and toHex
+            ' drop, giving all zeros.
             Comp1.Text = toBinary(2 ^ nbit - n - 1)
             Comp2.Text = toBinary(2 ^ nbit - n)
             Hex0.Text = toHex(n)
